@@ -21,7 +21,7 @@ Public Class SetContrast
 
     Public Overloads Function ShowDialog(ByVal iValue As Integer) As DialogResult
         ' Zero maps to the slider minimum. Values outside 35 to 70 make TrackBar throw.
-        If iValue = 0 Then iValue = 35
+        If iValue = 0 Then iValue = TrackBar1.Minimum
 
         ' Set directly, since ValueChanged does not fire when the value is already 35.
         lblValue.Text = CStr(iValue)
